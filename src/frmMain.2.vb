@@ -225,7 +225,7 @@ Partial Public Class frmMain
         Return Chr(34) & Replace(texte, Chr(34), Chr(34) + Chr(34)) & Chr(34)
     End Function
 
-    Private Sub TabEXTypeCreature_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabEXTypeCreature_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabEXTypeCreature.Enter
         'Dans ce TabEX, on va garder l'habitude d'afficher à chaque changement
         'un niveau 
 

@@ -113,6 +113,15 @@ Partial Public Class frmMain
         Me.Close()
     End Sub
 
+    'Cette méthode est appelée au chargement de l'écran principal de l'application
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        NomBase = Application.StartupPath & "\Database\DalvaRa.mdb"
+        Driver = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
+        Dalvara = Driver & NomBase
+        ' La naissance n'est possible qu'après le tirage d'un héros (btnCreerHeros_Click)
+        mnuContextNaissanceCreature.Enabled = False
+    End Sub
+
     'Cette méthode est appelée lors de la fermeture de l'écran principal de l'application
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Closing the main window ends the whole application, other open forms included.

@@ -132,6 +132,41 @@ Partial Public Class frmMain
 
     End Sub
 
+    ' _______________________  Lister types créature et créatures  ________________________
+    Private Sub AfficherDataTypeCreature()
+        'Affiche tous les types créature dans le datagrid, l'Id en colonne 0
+        Dim objOleDbDataAdapter As New OleDb.OleDbDataAdapter("SELECT IDTypeCreature, LibelleTypeCreature FROM TypeCreature", Dalvara)
+        RemplirDatagrid(DataTypeCreature, objOleDbDataAdapter)
+    End Sub
+
+    Private Sub AfficherDataTypeCreatureNiv1()
+        'Affiche les types créature que le héros tiré peut prendre : chaque note entre Requis et Restriction
+        Dim objOleDbDataAdapter As New OleDb.OleDbDataAdapter("SELECT IDTypeCreature, LibelleTypeCreature FROM TypeCreature" & _
+            " WHERE ? BETWEEN RequisCourageCreature AND RestrictionCourageCreature" & _
+            " AND ? BETWEEN RequisIntelligenceCreature AND RestrictionIntelligenceCreature" & _
+            " AND ? BETWEEN RequisCharismeCreature AND RestrictionCharismeCreature" & _
+            " AND ? BETWEEN RequisAdresseCreature AND RestrictionAdresseCreature" & _
+            " AND ? BETWEEN RequisForceCreature AND RestrictionForceCreature", Dalvara)
+        For Each intNote As Integer In New Integer() {intCourage, intIntelligence, intCharisme, intAdresse, intForce}
+            objOleDbDataAdapter.SelectCommand.Parameters.AddWithValue("?", intNote)
+        Next
+        RemplirDatagrid(DataTypeCreature, objOleDbDataAdapter)
+    End Sub
+
+    Private Sub AfficherDataCreature()
+        'Affiche toutes les créatures dans le datagrid, l'Id en colonne 0
+        Dim objOleDbDataAdapter As New OleDb.OleDbDataAdapter("SELECT IDCreature, Nom FROM Creature", Dalvara)
+        RemplirDatagrid(DataCreature, objOleDbDataAdapter)
+    End Sub
+
+    Private Sub RemplirDatagrid(ByVal objDatagrid As DataGridView, ByVal objOleDbDataAdapter As OleDb.OleDbDataAdapter)
+        Dim objDataSet As New DataSet
+        objOleDbDataAdapter.Fill(objDataSet, "Liste")
+        'Liste en lecture seule : pas de ligne vide d'ajout, que Mono laisse cliquer sans Id
+        objDatagrid.AllowUserToAddRows = False
+        objDatagrid.DataSource = objDataSet.Tables("Liste")
+    End Sub
+
     Private Sub DataTypeCreature_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataTypeCreature.CellClick
         TypeAction = "Consultation"
         AfficherTypeCreature()
