@@ -1,0 +1,80 @@
+Imports System.IO
+Imports DalvaRa
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Opens DalvaRa's main window as the program does, on a new database made from the shipped schema.
+''' </summary>
+Module Fenetres
+
+    Public ReadOnly Property CheminBase As String = Path.Combine(Application.StartupPath, "Database", "DalvaRa.mdb")
+
+    ' dotnet test runs the tests in its own test host, so the program's files are put beside that
+    ' executable, where the program looks for them (Application.StartupPath).
+    Private Sub InstallerFichiers()
+        Dim source As String = AppDomain.CurrentDomain.BaseDirectory
+        For Each fichier As String In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
+            Dim relatif As String = fichier.Substring(source.Length).TrimStart(Path.DirectorySeparatorChar)
+            If relatif.StartsWith("Database") OrElse relatif.StartsWith("Fiches") OrElse relatif.StartsWith("Aide") OrElse relatif.EndsWith(".png") Then
+                Dim cible As String = Path.Combine(Application.StartupPath, relatif)
+                Directory.CreateDirectory(Path.GetDirectoryName(cible))
+                File.Copy(fichier, cible, True)
+            End If
+        Next
+    End Sub
+
+    ' A new database: the stand-in creates it from DalvaRa.sql on the next connection.
+    Public Sub NouvelleBase()
+        InstallerFichiers()
+        File.Delete(CheminBase)
+        Dalvara = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Database\DalvaRa.mdb"
+    End Sub
+
+    ' Stores a type through the program's own AjouteModifLigne; Requis and Restriction are
+    ' {Courage, Intelligence, Charisme, Adresse, Force}.
+    Public Sub AjouterType(ByVal Libelle As String, ByVal Requis As Integer(), ByVal Restriction As Integer(),
+                           Optional ByVal EnergieAstrale As Integer = 0, Optional ByVal Karma As Integer = 0)
+        Dim valeurs As New List(Of Object) From {Libelle, 30, EnergieAstrale, Karma}
+        valeurs.AddRange(Requis.Cast(Of Object))
+        valeurs.AddRange(Restriction.Cast(Of Object))
+        AjouteModifLigne("INSERT INTO TypeCreature (LibelleTypeCreature, EnergieVitaleCreature, EnergieAstraleCreature, KarmaCreature," &
+            " RequisCourageCreature, RequisIntelligenceCreature, RequisCharismeCreature, RequisAdresseCreature, RequisForceCreature," &
+            " RestrictionCourageCreature, RestrictionIntelligenceCreature, RestrictionCharismeCreature, RestrictionAdresseCreature, RestrictionForceCreature," &
+            " MinimumCourageCreature, MinimumIntelligenceCreature, MinimumCharismeCreature, MinimumAdresseCreature, MinimumForceCreature," &
+            " MaximumCourageCreature, MaximumIntelligenceCreature, MaximumCharismeCreature, MaximumAdresseCreature, MaximumForceCreature," &
+            " CheminImageCreature, DescriptionCreature)" &
+            " VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, 8, 8, 8, 8, 8, 13, 13, 13, 13, 13, ' ', ' ')", valeurs.ToArray())
+    End Sub
+
+    Public ReadOnly Libre As Integer() = {0, 0, 0, 0, 0}
+    Public ReadOnly SansRestriction As Integer() = {20, 20, 20, 20, 20}
+
+    ' The main window, the program's default instance of frmMain, shown and loaded.
+    Public Function OuvrirFenetre() As frmMain
+        Dim fenetre As frmMain = Global.DalvaRa.My.MyProject.Forms.frmMain
+        fenetre.Show()
+        Attendre()
+        Return fenetre
+    End Function
+
+    Public Sub FermerFenetres()
+        For Each fenetre As Form In Application.OpenForms.Cast(Of Form).ToList()
+            fenetre.Dispose()
+        Next
+    End Sub
+
+    Public Sub Attendre(Optional ByVal millisecondes As Integer = 300)
+        Dim fin As Date = Now.AddMilliseconds(millisecondes)
+        Do While Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ' The text of the rows that a grid lists, column 1 (the name beside the id).
+    Public Function Noms(ByVal grille As DataGridView) As List(Of String)
+        Return grille.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToList()
+    End Function
+
+End Module
