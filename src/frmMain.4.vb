@@ -161,7 +161,7 @@ Partial Public Class frmMain
     '-------------------------------------------------------
     'Cette méthode permet de sélectionner un fichier image
 
-    Private Sub btnParcourir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnParcourir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnParcourir.Click
 
         Dim s As Stream
         Dim maBrowse As OpenFileDialog
@@ -193,7 +193,7 @@ Partial Public Class frmMain
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub btnAfficherTousTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAfficherTousTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAfficherTousTypes.Click
         AfficherDataTypeCreature()
         BloquerControlesTypeCreature()
     End Sub

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports DalvaRa
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -27,6 +28,8 @@ Module Fenetres
     ' A new database: the stand-in creates it from DalvaRa.sql on the next connection.
     Public Sub NouvelleBase()
         InstallerFichiers()
+        intIDTypeCreature = 0
+        intIDCreature = 0
         File.Delete(CheminBase)
         Dalvara = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Database\DalvaRa.mdb"
     End Sub
@@ -70,6 +73,53 @@ Module Fenetres
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
+    End Sub
+
+    ' A click on a row of a grid, as the mouse gives it: the row becomes current, then CellClick.
+    Public Sub CliquerLigne(ByVal grille As DataGridView, ByVal ligne As Integer)
+        grille.CurrentCell = grille(0, ligne)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grille, {New DataGridViewCellEventArgs(0, ligne)})
+    End Sub
+
+    ' Runs an action that opens a modal dialog, and hands that dialog to repondre once it shows.
+    Public Sub RepondreDialogue(ByVal repondre As Action(Of Form), ByVal action As Action)
+        Dim avant As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
+        Dim minuterie As New Timer With {.Interval = 100}
+        AddHandler minuterie.Tick, Sub()
+                                       Dim dialogue As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not avant.Contains(f) AndAlso f.Modal)
+                                       If dialogue IsNot Nothing Then
+                                           minuterie.Stop()
+                                           repondre(dialogue)
+                                       End If
+                                   End Sub
+        minuterie.Start()
+        Try
+            action()
+        Finally
+            minuterie.Dispose()
+        End Try
+    End Sub
+
+    ' Answers the message box that the action shows, and returns its text (Nothing if none showed).
+    Public Function Message(ByVal reponse As DialogResult, ByVal action As Action) As String
+        Dim texte As String = Nothing
+        RepondreDialogue(Sub(boite)
+                             texte = CStr(boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(boite))
+                             boite.DialogResult = reponse
+                         End Sub, action)
+        Return texte
+    End Function
+
+    ' Fills a type's required fields: its name, vital energy, and minimum 8 and maximum 13 of each.
+    Public Sub RemplirType(ByVal fenetre As frmMain, ByVal Libelle As String)
+        fenetre.txtTypeCreature.Text = Libelle
+        fenetre.txtEnergieVitale.Text = "30"
+        For Each champ As TextBox In {fenetre.txtMinimumCourage, fenetre.txtMinimumIntelligence, fenetre.txtMinimumCharisme, fenetre.txtMinimumAdresse, fenetre.txtMinimumForce}
+            champ.Text = "8"
+        Next
+        For Each champ As TextBox In {fenetre.txtMaximumCourage, fenetre.txtMaximumIntelligence, fenetre.txtMaximumCharisme, fenetre.txtMaximumAdresse, fenetre.txtMaximumForce}
+            champ.Text = "13"
+        Next
     End Sub
 
     ' The text of the rows that a grid lists, column 1 (the name beside the id).
