@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnEnregistrerCreature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEnregistrerCreature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnregistrerCreature.Click
 
         Connexion(Dalvara)
 
@@ -235,7 +235,7 @@ Partial Public Class frmMain
 
 
     End Sub
-    Private Sub TabEXCreatures_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabEXCreatures_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabEXCreatures.Enter
 
         AfficherDataCreature()
 
@@ -243,7 +243,7 @@ Partial Public Class frmMain
         lblGrosNom.Text = "Nom - Type de créature - Niveau"
 
     End Sub
-    Private Sub TabEXCredits_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabEXCredits_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabEXCredits.Enter
 
         Dim strChemin As String = Application.StartupPath
         strChemin = strChemin & "\Aide\aide.html"

@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub mnuFichePerso_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuFichePerso_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFichePerso.Click
         Dim drCreature As DataRow
         Dim dsCreature As New DataSet
         Dim intLigne As Integer = DataCreature.CurrentCellAddress.Y
@@ -109,7 +109,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnFermer_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnFermer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFermer.Click
         Me.Close()
     End Sub
 
@@ -125,13 +125,15 @@ Partial Public Class frmMain
     'Cette méthode est appelée lors de la fermeture de l'écran principal de l'application
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Closing the main window ends the whole application, other open forms included.
+        ' Mono's Application.Exit raises Closing again on this form: the handler runs once.
+        RemoveHandler Me.Closing, AddressOf frmMain_Closing
         Application.Exit()
     End Sub
 
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ''''Cette fonction gère le déplacement de la fenêtre principale
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub pctTitre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pctTitre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctTitre.MouseDown
         ' The grab offset inside the title image is kept so the same point stays under the cursor
         ' while dragging.
         DepartX = CShort(e.X)
@@ -141,11 +143,11 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub pctTitre_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pctTitre_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctTitre.MouseLeave
 
     End Sub
 
-    Private Sub pctTitre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pctTitre_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctTitre.MouseMove
         If e.Button = MouseButtons.Left Then
             ' Adds the cursor's drift from the grab point; e.g. grabbed at X=10, now at X=25, the
             ' window moves 15 pixels right.
@@ -154,7 +156,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub pctTitre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pctTitre_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctTitre.MouseUp
         Me.Opacity = 1
     End Sub
 
@@ -189,7 +191,7 @@ Partial Public Class frmMain
         ActiverBoutonEnregistrerTypeCreature()
     End Sub
 
-    Private Sub btnReduire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReduire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReduire.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 

@@ -220,7 +220,7 @@ Partial Public Class frmMain
     End Sub
 
     ' Clique sur menu contextuel Supprimer créature
-    Private Sub mnuContextSupprimerCreature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuContextSupprimerCreature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuContextSupprimerCreature.Click
         If intIDCreature > 0 Then
             SupprimerCreature()
         Else

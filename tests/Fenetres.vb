@@ -50,6 +50,19 @@ Module Fenetres
             " VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, 8, 8, 8, 8, 8, 13, 13, 13, 13, 13, ' ', ' ')", valeurs.ToArray())
     End Sub
 
+    ' Stores a creature of the given type through AjouteModifLigne, with Vitesse 0.
+    Public Sub AjouterCreature(ByVal Nom As String, ByVal IDTypeCreature As Integer)
+        AjouteModifLigne("INSERT INTO Creature (Nom, Sexe, IDTypeCreature, Courage, Intelligence, Charisme, Adresse, Force, EnergieVitale," &
+            " EnergieAstrale, Karma, PointsAventure, Fortune, Attaque, Parade, PoidsPortable, Niveau, Vitesse, Endurance, ClasseMonstre)" &
+            " VALUES (?, 'Femme', ?, 9, 10, 11, 12, 13, 30, 0, 0, 0, 90, 10, 8, 1300, 1, 0, 43, 0)", Nom, IDTypeCreature)
+    End Sub
+
+    ' Selects a tab as a click on it does, and lets its Enter run.
+    Public Sub Onglet(ByVal fenetre As frmMain, ByVal page As TabPage)
+        fenetre.TabEXTypeCreature.SelectedTab = page
+        Attendre()
+    End Sub
+
     Public ReadOnly Libre As Integer() = {0, 0, 0, 0, 0}
     Public ReadOnly SansRestriction As Integer() = {20, 20, 20, 20, 20}
 
