@@ -37,12 +37,17 @@ Public Class HerosTests
         Assert.Contains("fortune 130", vus)
     End Sub
 
-    <Fact>
-    Public Sub NaissanceCreeLaCreatureDuTypeChoisi()
+    ' Draws a hero, then right-click > Naissance créature on the first type listed.
+    Private Function OuvrirNaissance() As frmNaissanceCreature
         fenetre.btnCreerHeros.PerformClick()
         CliquerLigne(fenetre.DataTypeCreature, 0)
         fenetre.mnuContextNaissanceCreature.PerformClick()
-        Dim naissance As frmNaissanceCreature = Global.DalvaRa.My.MyProject.Forms.frmNaissanceCreature
+        Return Global.DalvaRa.My.MyProject.Forms.frmNaissanceCreature
+    End Function
+
+    <Fact>
+    Public Sub NaissanceCreeLaCreatureDuTypeChoisi()
+        Dim naissance As frmNaissanceCreature = OuvrirNaissance()
         Assert.True(naissance.Visible)
         Assert.Equal("Humain", naissance.lblTypeCreature.Text)
         Assert.Equal("1", naissance.txtNiveau.Text)
@@ -66,10 +71,7 @@ Public Class HerosTests
 
     <Fact>
     Public Sub DonnerNaissanceResteInactifSansNom()
-        fenetre.btnCreerHeros.PerformClick()
-        CliquerLigne(fenetre.DataTypeCreature, 0)
-        fenetre.mnuContextNaissanceCreature.PerformClick()
-        Dim naissance As frmNaissanceCreature = Global.DalvaRa.My.MyProject.Forms.frmNaissanceCreature
+        Dim naissance As frmNaissanceCreature = OuvrirNaissance()
 
         naissance.lstSexe.SelectedIndex = 0
         naissance.txtNom.Text = "  "
