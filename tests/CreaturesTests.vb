@@ -49,13 +49,12 @@ Public Class CreaturesTests
         Assert.Equal({"Merlin"}, Noms(fenetre.DataCreature))
     End Sub
 
-    ' Writes the sheet of the creature on the given row and returns it; Process.Start, which then
-    ' opens it, can't open a file under Mono.
+    ' Writes the sheet of the creature on the given row and returns it.
     Private Function Fiche(ByVal ligne As Integer, ByVal Nom As String) As String
         Dim chemin As String = Path.Combine(Application.StartupPath, "Fiches", "fiche-personnage-" & Nom & ".html")
         File.Delete(chemin)
         CliquerLigne(fenetre.DataCreature, ligne)
-        Record.Exception(Sub() fenetre.mnuFichePerso.PerformClick())
+        fenetre.mnuFichePerso.PerformClick()
         Return File.ReadAllText(chemin)
     End Function
 
