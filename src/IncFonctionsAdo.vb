@@ -14,7 +14,7 @@ Module incFonctionsAdo
     Sub Connexion(ByVal ChaineConnexion)
 
         ' Si la connexion n'est pas ouverte
-        If objConnexion.State <> ConnectionState.Open Then
+        If objConnexion Is Nothing OrElse objConnexion.State <> ConnectionState.Open Then
             objConnexion = New OleDbConnection
 
             ' Creation de la chaine de connexion
@@ -46,6 +46,7 @@ Module incFonctionsAdo
             connection.Close()
             Return True
         Catch ex As Exception
+            connection.Close()
             MsgBox(ex.ToString)
             Return False
         End Try
@@ -73,6 +74,7 @@ Module incFonctionsAdo
             connection.Close()
             Return True
         Catch ex As Exception
+            connection.Close()
             MsgBox(ex.ToString)
             Return False
         End Try

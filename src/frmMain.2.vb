@@ -5,6 +5,9 @@ Partial Public Class frmMain
 
         Connexion(Dalvara)
 
+        ' Comme le bouton Enregistrer des types : nom, énergie vitale, minimums et maximums remplis
+        If Not btnEnregistrerTypeCreature.Enabled Then Exit Sub
+
         'Pour la gestion de guillemets:
         txtTypeCreature.Text = Replace(txtTypeCreature.Text, Chr(34), Chr(34) + Chr(34))
         txtDescription.Text = Replace(txtDescription.Text, Chr(34), Chr(34) + Chr(34))

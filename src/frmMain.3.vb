@@ -371,6 +371,7 @@ Partial Public Class frmMain
                 ' Image.FromFile keeps the file open for as long as the image is alive, so the
                 ' chosen picture file stays in use while it is previewed.
                 Dim picduree As Image = Image.FromFile(txtCheminImage.Text)
+                If Not pctImage.BackgroundImage Is Nothing Then pctImage.BackgroundImage.Dispose()
                 pctImage.BackgroundImage = picduree
 
             Catch ex As Exception

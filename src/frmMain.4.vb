@@ -17,8 +17,7 @@ Partial Public Class frmMain
 
         ' An empty first cell skips the sheet entirely and resets the current creature ID to 0.
         If dgvCellule.Value Is DBNull.Value = False Then
-            ' Convert.ToInt16 throws on IDs above 32767.
-            intIDCreature = Convert.ToInt16(dgvCellule.Value)
+            intIDCreature = Convert.ToInt32(dgvCellule.Value)
 
             strRequeteTypeCreature = "SELECT * FROM Creature INNER JOIN TypeCreature ON Creature.IDTypeCreature = TypeCreature.IDTypeCreature " & _
                                      " WHERE  IDCreature = " & intIDCreature
@@ -180,12 +179,11 @@ Partial Public Class frmMain
             If Not (s Is Nothing) Then
                 s.Close()
             End If
-        End If
 
-        ' Affichage dans la textbox
-        Me.txtCheminImage.Text = maBrowse.FileName
-        ' This also runs when the dialog is cancelled.
-        FichierExist(maBrowse.FileName, False)
+            ' Affichage dans la textbox
+            Me.txtCheminImage.Text = maBrowse.FileName
+            FichierExist(maBrowse.FileName, False)
+        End If
 
         'On appelle cette procédure afin de déterminer si le bouton modifier doit être Activé
         ActiverBoutonEnregistrerTypeCreature()

@@ -13,7 +13,7 @@ Partial Public Class frmMain
 
         If Not (objCellule.Value Is DBNull.Value) Then 'S'il n'y a pas le vide total
             'Ecrémage datagrid type créature
-            intIDTypeCreature = Convert.ToInt16(objCellule.Value)
+            intIDTypeCreature = Convert.ToInt32(objCellule.Value)
             'Requete sql
             Dim strRequetteSql As String = "SELECT * FROM TypeCreature WHERE IDTypeCreature = " & intIDTypeCreature
             Dim objOleDbDataAdapter As New OleDb.OleDbDataAdapter(strRequetteSql, Dalvara)
@@ -81,7 +81,7 @@ Partial Public Class frmMain
         Dim objCellule As System.Windows.Forms.DataGridViewCell = DataCreature(0, intNoCellule) 'conserve le no de colonne et de ligne de la case qui est cliquée pour connaitre l'Id de la créature
 
         If Not (objCellule.Value Is DBNull.Value) Then 'S'il n'y a pas le vide total
-            intIDCreature = Convert.ToInt16(objCellule.Value)
+            intIDCreature = Convert.ToInt32(objCellule.Value)
             'Requete sql
             Dim strRequetteSql As String = "SELECT * FROM Creature INNER JOIN TypeCreature ON Creature.IDTypeCreature = TypeCreature.IDTypeCreature  WHERE  IDCreature = " & intIDCreature
             Dim objOleDbDataAdapter As New OleDb.OleDbDataAdapter(strRequetteSql, Dalvara)
@@ -100,11 +100,11 @@ Partial Public Class frmMain
 
             txtCourageCreature.Text = IIf(objDataCreature("Courage") = 0, "", objDataCreature("Courage"))
             txtIntelligenceCreature.Text = IIf(objDataCreature("Intelligence") = 0, "", objDataCreature("Intelligence"))
-            txtCharismeCreature.Text = IIf(objDataCreature("Charisme") = 20, "", objDataCreature("Charisme"))
-            txtAdresseCreature.Text = IIf(objDataCreature("Adresse") = 20, "", objDataCreature("Adresse"))
-            txtForceCreature.Text = IIf(objDataCreature("Force") = 20, "", objDataCreature("Force"))
-            txtAttaqueCreature.Text = IIf(objDataCreature("Attaque") = 20, "", objDataCreature("Attaque"))
-            txtParadeCreature.Text = IIf(objDataCreature("Parade") = 20, "", objDataCreature("Parade"))
+            txtCharismeCreature.Text = IIf(objDataCreature("Charisme") = 0, "", objDataCreature("Charisme"))
+            txtAdresseCreature.Text = IIf(objDataCreature("Adresse") = 0, "", objDataCreature("Adresse"))
+            txtForceCreature.Text = IIf(objDataCreature("Force") = 0, "", objDataCreature("Force"))
+            txtAttaqueCreature.Text = IIf(objDataCreature("Attaque") = 0, "", objDataCreature("Attaque"))
+            txtParadeCreature.Text = IIf(objDataCreature("Parade") = 0, "", objDataCreature("Parade"))
 
             txtNiveauCreature.Text = objDataCreature("Niveau")
             txtPointsAventureCreature.Text = objDataCreature("PointsAventure")
@@ -235,11 +235,6 @@ Partial Public Class frmMain
         Dim strRequetteSql As String
         Connexion(Dalvara) 'Procédure dans incFonctionsAdo
 
-        'Remplacement du guillemet par deux guillemets pour permettre l'enregistrement dans la BD
-        txtTypeCreature.Text = Replace(txtTypeCreature.Text, """", """""")
-        txtDescription.Text = Replace(txtDescription.Text, """", """""")
-        txtCheminImage.Text = Replace(txtCheminImage.Text, """", """""")
-
         If Trim(txtEnergieAstrale.Text) = "" Then
             txtEnergieAstrale.Text = 0
         End If
@@ -293,6 +288,11 @@ Partial Public Class frmMain
                 Exit Sub
             End If
         Next
+
+        'Remplacement du guillemet par deux guillemets pour permettre l'enregistrement dans la BD
+        txtTypeCreature.Text = Replace(txtTypeCreature.Text, """", """""")
+        txtDescription.Text = Replace(txtDescription.Text, """", """""")
+        txtCheminImage.Text = Replace(txtCheminImage.Text, """", """""")
 
         Select Case TypeAction
 

@@ -66,8 +66,8 @@ Public Class frmNaissanceCreature
         'Insertion nouveau heros dans la table Creature
         incFonctionsAdo.Connexion(Dalvara)
 
-        ' Only Nom and Sexe are ? parameters; the other values are joined into the text. + binds
-        ' tighter than &, so Endurance is a sum: 20 vital energy + 12 force gives 32.
+        ' Only Nom, Sexe and Niveau are ? parameters; the other values are joined into the text.
+        ' + binds tighter than &, so Endurance is a sum: 20 vital energy + 12 force gives 32.
         Dim rq As String = " INSERT INTO  Creature (Nom, Sexe, " & _
         "IDTypeCreature, Courage, Intelligence, Charisme, Adresse, Force, EnergieVitale, EnergieAstrale, Karma, PointsAventure, Fortune, Attaque, Parade, " & _
         "PoidsPortable, Niveau, PortraitBlason, Vitesse, Endurance, ClasseMonstre, Description) " & _
@@ -75,11 +75,11 @@ Public Class frmNaissanceCreature
         intIDTypeCreature & ", " & intCourage & ", " & intIntelligence & ", " & intCharisme & ", " & _
         intAdresse & ", " & intForce & ", " & intEnergieVitale & ", " & intEnergieAstrale & ", " & intKarma & _
         ", 0, " & intFortune & ", " & intAttaque & ", " & intParade & ", " & _
-        intPoidsPortable & ", 1, """", 0, " & intEnergieVitale + intForce & ", 0, "" "")"
+        intPoidsPortable & ", ?, """", 0, " & intEnergieVitale + intForce & ", 0, "" "")"
 
-        ' OleDb binds by position, so the name must come before the sex to match the two ? in
-        ' order.
-        AjouteModifLigne(rq, txtNom.Text, lstSexe.Text)
+        ' OleDb binds by position, so the name, the sex and the level must come in the order of the
+        ' three ?.
+        AjouteModifLigne(rq, txtNom.Text, lstSexe.Text, txtNiveau.Text)
 
         frmMain.TabEXTypeCreature.Select()
         Me.Close()

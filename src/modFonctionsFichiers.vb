@@ -55,6 +55,7 @@ Module modFonctionsFichiers
                 Fichier = objFSO.OpenTextFile(Chemin, 8, False)
                 Fichier.writeLine(Contenu)
         End Select
+        If Not Fichier Is Nothing Then Fichier.Close()
         Fichier = Nothing
         objFSO = Nothing
     End Sub
@@ -84,11 +85,12 @@ Module modFonctionsFichiers
         If FichierExist(Chemin, False) = True Then
             Select Case ModeLecture
                 Case 0
-                    LireFichier = Fichier.readAll()
+                    If Fichier.AtEndOfStream Then LireFichier = "" Else LireFichier = Fichier.readAll()
                 Case 1
-                    LireFichier = Fichier.readLine()
+                    If Fichier.AtEndOfStream Then LireFichier = "" Else LireFichier = Fichier.readLine()
             End Select
         End If
+        Fichier.Close()
         objFSO = Nothing
     End Function
 

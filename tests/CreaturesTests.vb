@@ -76,4 +76,20 @@ Public Class CreaturesTests
         Assert.Contains("<th>Vitesse</th><td></td>", texte)
     End Sub
 
+    ' The sheet is read and written through these helpers: each stream is closed, and an empty file
+    ' reads as "".
+    <Fact>
+    Public Sub LesFichiersSeRelisentVidesOuApresUnAjout()
+        Dim chemin As String = Path.Combine(Path.GetTempPath(), "fichier-dalvara.txt")
+        File.Delete(chemin)
+        FichierExist(chemin, True)
+        Assert.Equal("", CStr(LireFichier(chemin, 0)))
+        Assert.Equal("", CStr(LireFichier(chemin, 1)))
+
+        CreerFichier(chemin, 2, "un")
+        CreerFichier(chemin, 2, "deux")
+
+        Assert.Equal("un" & vbCrLf & "deux" & vbCrLf, CStr(LireFichier(chemin, 0)))
+    End Sub
+
 End Class

@@ -73,6 +73,9 @@ Public Class TypesCreatureTests
         fenetre.mnuContextAjouterTypeCreature.PerformClick()
         Assert.False(fenetre.txtTypeCreature.ReadOnly)
         RemplirType(fenetre, "Orque")
+        ' The shared connection opens again after a Deconnexion.
+        Connexion(Dalvara)
+        Deconnexion(Dalvara)
 
         fenetre.btnEnregistrerTypeCreature.PerformClick()
 
@@ -182,6 +185,9 @@ Public Class TypesCreatureTests
                          End Sub, Sub() fenetre.btnParcourir.PerformClick())
         Assert.Equal(portrait, fenetre.txtCheminImage.Text)
         Assert.NotNull(fenetre.pctImage.BackgroundImage)
+        ' Cancelling the dialog keeps the chosen picture.
+        RepondreDialogue(Sub(dialogue) dialogue.Close(), Sub() fenetre.btnParcourir.PerformClick())
+        Assert.Equal(portrait, fenetre.txtCheminImage.Text)
         fenetre.btnEnregistrerTypeCreature.PerformClick()
 
         CliquerLigne(fenetre.DataTypeCreature, 1)
