@@ -9,9 +9,9 @@ Partial Public Class frmMain
         If Not btnEnregistrerTypeCreature.Enabled Then Exit Sub
 
         'Pour la gestion de guillemets:
-        txtTypeCreature.Text = Replace(txtTypeCreature.Text, Chr(34), Chr(34) + Chr(34))
-        txtDescription.Text = Replace(txtDescription.Text, Chr(34), Chr(34) + Chr(34))
-        txtCheminImage.Text = Replace(txtCheminImage.Text, Chr(34), Chr(34) + Chr(34))
+        txtTypeCreature.Text = Replace(txtTypeCreature.Text, AP, AP & AP)
+        txtDescription.Text = Replace(txtDescription.Text, AP, AP & AP)
+        txtCheminImage.Text = Replace(txtCheminImage.Text, AP, AP & AP)
 
         If Trim(txtEnergieAstrale.Text) = "" Then
             txtEnergieAstrale.Text = 0
@@ -74,7 +74,7 @@ Partial Public Class frmMain
                         "MaximumCharismeCreature, MaximumAdresseCreature, " & _
                         "MaximumForceCreature, CheminImageCreature, DescriptionCreature, " & _
                         "ModificationAutoriseeCreature)  " & _
-                        "VALUES (" & Chr(34) & txtTypeCreature.Text & Chr(34) & ", " & _
+                        "VALUES (" & AP & txtTypeCreature.Text & AP & ", " & _
                         ValeurNumerique(txtRequisCourage.Text) & ", " & _
                         ValeurNumerique(txtRequisIntelligence.Text) & ", " & _
                         ValeurNumerique(txtRequisCharisme.Text) & ", " & _
@@ -98,8 +98,8 @@ Partial Public Class frmMain
                         ValeurNumerique(txtMaximumCharisme.Text) & ", " & _
                         ValeurNumerique(txtMaximumAdresse.Text) & ", " & _
                         ValeurNumerique(txtMaximumForce.Text) & ", " & _
-                        Chr(34) & txtCheminImage.Text & Chr(34) & ", " & _
-                        Chr(34) & txtDescription.Text & Chr(34) & ", " & _
+                        AP & txtCheminImage.Text & AP & ", " & _
+                        AP & txtDescription.Text & AP & ", " & _
                         "-1)"
 
                 AjouteModifLigne(strRequete)
@@ -108,7 +108,7 @@ Partial Public Class frmMain
                 strRequete = " UPDATE  " & _
                             "TypeCreature  " & _
                             "SET  " & _
-                            "LibelleTypeCreature = " & Chr(34) & txtTypeCreature.Text & Chr(34) & ", " & _
+                            "LibelleTypeCreature = " & AP & txtTypeCreature.Text & AP & ", " & _
                             "RequisCourageCreature = " & ValeurNumerique(txtRequisCourage.Text) & ", " & _
                             "RequisIntelligenceCreature = " & ValeurNumerique(txtRequisIntelligence.Text) & ", " & _
                             "RequisCharismeCreature = " & ValeurNumerique(txtRequisCharisme.Text) & ", " & _
@@ -132,8 +132,8 @@ Partial Public Class frmMain
                             "MaximumCharismeCreature = " & ValeurNumerique(txtMaximumCharisme.Text) & ", " & _
                             "MaximumAdresseCreature = " & ValeurNumerique(txtMaximumAdresse.Text) & ", " & _
                             "MaximumForceCreature = " & ValeurNumerique(txtMaximumForce.Text) & ", " & _
-                            "CheminImageCreature = " & Chr(34) & txtCheminImage.Text & Chr(34) & ", " & _
-                            "DescriptionCreature = " & Chr(34) & txtDescription.Text & Chr(34) & ", " & _
+                            "CheminImageCreature = " & AP & txtCheminImage.Text & AP & ", " & _
+                            "DescriptionCreature = " & AP & txtDescription.Text & AP & ", " & _
                             "ModificationAutoriseeCreature = -1  " & _
                             "WHERE  " & _
                             "IDTypeCreature = " & intIDTypeCreature
@@ -225,7 +225,7 @@ Partial Public Class frmMain
         If Double.TryParse(texte, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, valeur) Then
             Return valeur.ToString("R", System.Globalization.CultureInfo.InvariantCulture)
         End If
-        Return Chr(34) & Replace(texte, Chr(34), Chr(34) + Chr(34)) & Chr(34)
+        Return AP & Replace(texte, AP, AP & AP) & AP
     End Function
 
     Private Sub TabEXTypeCreature_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabEXTypeCreature.Enter

@@ -10,7 +10,7 @@ Partial Public Class frmMain
         Dim intLigne As Integer = DataCreature.CurrentCellAddress.Y
         Dim dgvCellule As DataGridViewCell = DataCreature.Item(0, intLigne)
         Dim odaCreature As OleDbDataAdapter
-        Dim strRequeteTypeCreature, cheminImageTitrePerso, strNomCreature, strSexeCrature, strTypeCreature As String
+        Dim strRequeteTypeCreature, cheminImageTitrePerso, strNomCreature, strSexeCreature, strTypeCreature As String
         Dim strEnergieVitale, strEnergieAstrale, strKarma, strFortune, strCourage, strIntelligence As String
         Dim strCharisme, strAdresse, strForce, strAttaque, strParade, strNiveau, strPointsAventure As String
         Dim strPoidsPortable, strVitesse, strEndurance, strPortrait As String
@@ -28,32 +28,32 @@ Partial Public Class frmMain
             drCreature = dsCreature.Tables("Creature").Rows(0)
 
             cheminImageTitrePerso = "file:///" & Application.StartupPath() & "/titre-fiche-perso.png"
-            strNomCreature = CType(drCreature.Item("Nom"), String)
-            strSexeCrature = CStr(drCreature.Item("Sexe"))
-            strTypeCreature = CStr(drCreature.Item("LibelleTypeCreature"))
+            strNomCreature = drCreature.Item("Nom")
+            strSexeCreature = drCreature.Item("Sexe")
+            strTypeCreature = drCreature.Item("LibelleTypeCreature")
             ' Zero is printed as a blank field on the sheet rather than as "0"; the same applies
             ' to the other stats compared with 0 below.
-            strEnergieVitale = CStr(IIf(drCreature.Item("EnergieVitaleCreature") = 0, "", drCreature.Item("EnergieVitaleCreature")))
-            strEnergieAstrale = CStr(IIf(drCreature.Item("EnergieAstraleCreature") = 0, "", drCreature.Item("EnergieAstraleCreature")))
-            strKarma = CStr(IIf(drCreature.Item("KarmaCreature") = 0, "", drCreature.Item("KarmaCreature")))
-            strFortune = CStr(IIf(drCreature.Item("Fortune") = 0, "", drCreature.Item("Fortune")))
-            strCourage = CStr(IIf(drCreature.Item("Courage") = 0, "", drCreature.Item("Courage")))
-            strIntelligence = CStr(IIf(drCreature.Item("Intelligence") = 0, "", drCreature.Item("Intelligence")))
+            strEnergieVitale = IIf(drCreature.Item("EnergieVitaleCreature") = 0, "", drCreature.Item("EnergieVitaleCreature"))
+            strEnergieAstrale = IIf(drCreature.Item("EnergieAstraleCreature") = 0, "", drCreature.Item("EnergieAstraleCreature"))
+            strKarma = IIf(drCreature.Item("KarmaCreature") = 0, "", drCreature.Item("KarmaCreature"))
+            strFortune = IIf(drCreature.Item("Fortune") = 0, "", drCreature.Item("Fortune"))
+            strCourage = IIf(drCreature.Item("Courage") = 0, "", drCreature.Item("Courage"))
+            strIntelligence = IIf(drCreature.Item("Intelligence") = 0, "", drCreature.Item("Intelligence"))
             ' These five stats print blank when they equal 20, not 0, so a stored 20 shows as an
             ' empty field and 0 shows as "0".
-            strCharisme = CStr(IIf(drCreature.Item("Charisme") = 20, "", drCreature.Item("Charisme")))
-            strAdresse = CStr(IIf(drCreature.Item("Adresse") = 20, "", drCreature.Item("Adresse")))
-            strForce = CStr(IIf(drCreature.Item("Force") = 20, "", drCreature.Item("Force")))
-            strAttaque = CStr(IIf(drCreature.Item("Attaque") = 20, "", drCreature.Item("Attaque")))
-            strParade = CStr(IIf(drCreature.Item("Parade") = 20, "", drCreature.Item("Parade")))
-            strNiveau = CStr(drCreature.Item("Niveau"))
-            strPointsAventure = CStr(drCreature.Item("PointsAventure"))
-            strPoidsPortable = CStr(drCreature.Item("PoidsPortable"))
-            strVitesse = CStr(IIf(drCreature.Item("Vitesse") = 0, "", drCreature.Item("Vitesse")))
-            strEndurance = CStr(drCreature.Item("Endurance"))
+            strCharisme = IIf(drCreature.Item("Charisme") = 20, "", drCreature.Item("Charisme"))
+            strAdresse = IIf(drCreature.Item("Adresse") = 20, "", drCreature.Item("Adresse"))
+            strForce = IIf(drCreature.Item("Force") = 20, "", drCreature.Item("Force"))
+            strAttaque = IIf(drCreature.Item("Attaque") = 20, "", drCreature.Item("Attaque"))
+            strParade = IIf(drCreature.Item("Parade") = 20, "", drCreature.Item("Parade"))
+            strNiveau = drCreature.Item("Niveau")
+            strPointsAventure = drCreature.Item("PointsAventure")
+            strPoidsPortable = drCreature.Item("PoidsPortable")
+            strVitesse = IIf(drCreature.Item("Vitesse") = 0, "", drCreature.Item("Vitesse"))
+            strEndurance = drCreature.Item("Endurance")
             ' A null portrait leaves the image path empty; otherwise the stored path is turned
             ' into a file URI.
-            strPortrait = CStr(IIf(drCreature.Item("PortraitBlason") Is DBNull.Value, "", "file:///" & drCreature.Item("PortraitBlason")))
+            strPortrait = IIf(drCreature.Item("PortraitBlason") Is DBNull.Value, "", "file:///" & drCreature.Item("PortraitBlason"))
 
             odaCreature = Nothing
             drCreature = Nothing
@@ -64,7 +64,7 @@ Partial Public Class frmMain
             ' already inserted, so a value containing another token's text is substituted again.
             contenuFichier = Replace(contenuFichier, "STR_CHEMIN_TITRE", cheminImageTitrePerso)
             contenuFichier = Replace(contenuFichier, "STR_NOM", strNomCreature)
-            contenuFichier = Replace(contenuFichier, "STR_SEXE", strSexeCrature)
+            contenuFichier = Replace(contenuFichier, "STR_SEXE", strSexeCreature)
             contenuFichier = Replace(contenuFichier, "STR_TYPE", strTypeCreature)
             contenuFichier = Replace(contenuFichier, "STR_COURAGE", strCourage)
             contenuFichier = Replace(contenuFichier, "STR_INTELLIGENCE", strIntelligence)
@@ -98,7 +98,7 @@ Partial Public Class frmMain
 
             ' The file name comes from the creature name, so creatures with the same name write to
             ' the same sheet path.
-            Dim cheminFichier As Object = Application.StartupPath & "\Fiches\fiche-personnage-" & strNomCreature & ".html"
+            Dim cheminFichier As String = Application.StartupPath & "\Fiches\fiche-personnage-" & strNomCreature & ".html"
 
             CreerFichier(cheminFichier, 1, contenuFichier)
             ' Opens the sheet with whatever program is registered for .html files.
@@ -135,8 +135,8 @@ Partial Public Class frmMain
     Private Sub pctTitre_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pctTitre.MouseDown
         ' The grab offset inside the title image is kept so the same point stays under the cursor
         ' while dragging.
-        DepartX = CShort(e.X)
-        DepartY = CShort(e.Y)
+        DepartX = e.X
+        DepartY = e.Y
         ' The window is semi-transparent during a drag and restored to opaque on mouse up.
         Me.Opacity = 0.75
     End Sub

@@ -41,34 +41,32 @@ Partial Public Class frmMain
 
         btnEnregistrerCreature.Enabled = False
 
-        ' A single opaque colour, held in an Object, is shared by all the locked fields so they
-        ' look alike.
-        Dim Couelur As Object
-        Couelur = System.Drawing.Color.FromArgb(255, 238, 228, 218)
+        ' A single opaque colour is shared by all the locked fields so they look alike.
+        Dim CouleurBloquee = System.Drawing.Color.FromArgb(255, 238, 228, 218)
 
-        txtNomCreature.BackColor = Couelur
-        txtSexeCreature.BackColor = Couelur
-        txtTypeCreatureCreature.BackColor = Couelur
-        txtEnergieVitaleCreature.BackColor = Couelur
-        txtEnergieAstraleCreature.BackColor = Couelur
-        txtKarmaCreature.BackColor = Couelur
-        txtFortuneCreature.BackColor = Couelur
-        txtCourageCreature.BackColor = Couelur
-        txtIntelligenceCreature.BackColor = Couelur
-        txtCharismeCreature.BackColor = Couelur
-        txtAdresseCreature.BackColor = Couelur
-        txtForceCreature.BackColor = Couelur
-        txtAttaqueCreature.BackColor = Couelur
-        txtParadeCreature.BackColor = Couelur
-        txtNiveauCreature.BackColor = Couelur
-        txtPointsAventureCreature.BackColor = Couelur
-        txtPoidsPortableCreature.BackColor = Couelur
-        txtVitesseCreature.BackColor = Couelur
-        txtEnduranceCreature.BackColor = Couelur
-        txtClasseMonstreCreature.BackColor = Couelur
+        txtNomCreature.BackColor = CouleurBloquee
+        txtSexeCreature.BackColor = CouleurBloquee
+        txtTypeCreatureCreature.BackColor = CouleurBloquee
+        txtEnergieVitaleCreature.BackColor = CouleurBloquee
+        txtEnergieAstraleCreature.BackColor = CouleurBloquee
+        txtKarmaCreature.BackColor = CouleurBloquee
+        txtFortuneCreature.BackColor = CouleurBloquee
+        txtCourageCreature.BackColor = CouleurBloquee
+        txtIntelligenceCreature.BackColor = CouleurBloquee
+        txtCharismeCreature.BackColor = CouleurBloquee
+        txtAdresseCreature.BackColor = CouleurBloquee
+        txtForceCreature.BackColor = CouleurBloquee
+        txtAttaqueCreature.BackColor = CouleurBloquee
+        txtParadeCreature.BackColor = CouleurBloquee
+        txtNiveauCreature.BackColor = CouleurBloquee
+        txtPointsAventureCreature.BackColor = CouleurBloquee
+        txtPoidsPortableCreature.BackColor = CouleurBloquee
+        txtVitesseCreature.BackColor = CouleurBloquee
+        txtEnduranceCreature.BackColor = CouleurBloquee
+        txtClasseMonstreCreature.BackColor = CouleurBloquee
 
-        txtCheminImageCreature.BackColor = Couelur
-        txtDescriptionCreature.BackColor = Couelur
+        txtCheminImageCreature.BackColor = CouleurBloquee
+        txtDescriptionCreature.BackColor = CouleurBloquee
 
 
     End Sub
@@ -133,123 +131,123 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' Lets through digit characters and backspace (code 8) only, and marks every other key as
+    ''' Lets through digit characters and backspace only, and marks every other key as
     ''' handled so it never reaches the box. Only typed keys pass through this filter.
     ''' </summary>
     Private Sub txtEnergieVitale_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnergieVitale.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtEnergieAstrale_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnergieAstrale.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtKarma_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKarma.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
 
     Private Sub txtRequisCourage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRequisCourage.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRequisIntelligence_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRequisIntelligence.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRequisAdresse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRequisAdresse.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
 
     Private Sub txtRequisCharisme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRequisCharisme.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRequisForce_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRequisForce.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     ''' <summary>
-    ''' Same filter as the digits-only fields, but it also lets the minus sign (code 45) through so
+    ''' Same filter as the digits-only fields, but it also lets the minus sign through so
     ''' negative values can be typed. The Restriction, Minimum and Maximum fields use this form; the
     ''' Requis and energy fields do not.
     ''' </summary>
     Private Sub txtRestrictionCourage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRestrictionCourage.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRestrictionIntelligence_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRestrictionIntelligence.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRestrictionCharisme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRestrictionCharisme.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRestrictionAdresse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRestrictionAdresse.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtRestrictionForce_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRestrictionForce.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMinimumCourage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumCourage.KeyPress
 
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMinimumIntelligence_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumIntelligence.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
 
     Private Sub txtMinimumCharisme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumCharisme.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
 
     Private Sub txtMinimumAdresse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumAdresse.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMinimumForce_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMinimumForce.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
@@ -257,32 +255,32 @@ Partial Public Class frmMain
 
     Private Sub txtMaximumCourage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaximumCourage.KeyPress
 
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMaximumIntelligence_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaximumIntelligence.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMaximumCharisme_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaximumCharisme.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub txtMaximumAdresse_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaximumAdresse.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
 
     End Sub
 
     Private Sub txtMaximumForce_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaximumForce.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 And Not Asc(e.KeyChar) = 45 Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "-"c Then
             e.Handled = True
         End If
     End Sub
@@ -370,9 +368,9 @@ Partial Public Class frmMain
             Try
                 ' Image.FromFile keeps the file open for as long as the image is alive, so the
                 ' chosen picture file stays in use while it is previewed.
-                Dim picduree As Image = Image.FromFile(txtCheminImage.Text)
+                Dim imgApercu As Image = Image.FromFile(txtCheminImage.Text)
                 If Not pctImage.BackgroundImage Is Nothing Then pctImage.BackgroundImage.Dispose()
-                pctImage.BackgroundImage = picduree
+                pctImage.BackgroundImage = imgApercu
 
             Catch ex As Exception
                 txtCheminImage.Text = ""

@@ -88,9 +88,9 @@ Public Class frmNaissanceCreature
 
     Private Sub txtNiveau_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNiveau.KeyPress
 
-        ' Only characters IsNumeric accepts and backspace (code 8) get through.
+        ' Only characters IsNumeric accepts and backspace get through.
         If Not IsNumeric(e.KeyChar) Then
-            If Not Asc(e.KeyChar) = 8 Then
+            If Not e.KeyChar = ControlChars.Back Then
                 e.Handled = True
             End If
         End If

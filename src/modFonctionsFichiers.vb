@@ -4,28 +4,24 @@ Module modFonctionsFichiers
     ''' still yields False.
     ''' </summary>
     Function DossierExist(ByVal CheminDossier, ByVal blnCreerDossier)
-        Dim objFSO, Fso
+        Dim objFSO
         objFSO = CreateObject("Scripting.FileSystemObject")
-        Fso = objFSO
-        DossierExist = Fso.FolderExists(CheminDossier)
+        DossierExist = objFSO.FolderExists(CheminDossier)
         If (DossierExist = False) And (blnCreerDossier = True) Then
             CreerDossier(CheminDossier)
         End If
-        Fso = Nothing
         objFSO = Nothing
     End Function
     ''' <summary>
     ''' Same rule for files: one created empty here still yields False.
     ''' </summary>
     Function FichierExist(ByVal Chemin, ByVal blnCreerFichier)
-        Dim objFSO, Fso
+        Dim objFSO
         objFSO = CreateObject("Scripting.FileSystemObject")
-        Fso = objFSO
-        FichierExist = Fso.FileExists(Chemin)
+        FichierExist = objFSO.FileExists(Chemin)
         If (FichierExist = False) And (blnCreerFichier = True) Then
             CreerFichier(Chemin, 0, "")
         End If
-        Fso = Nothing
         objFSO = Nothing
     End Function
     Sub CreerDossier(ByVal Chemin)
